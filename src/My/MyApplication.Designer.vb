@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.JallaLin.Intro
+            Me.MainForm = Global.JallaLin.Jntro
         End Sub
     End Class
 End Namespace
