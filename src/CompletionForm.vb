@@ -1,0 +1,3 @@
+Public Class CompletionForm
+
+End Class
