@@ -30,6 +30,6 @@ Public Class Jntro
     End Sub
 
     Private Sub LinkLabel1_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-
+        System.Diagnostics.Process.Start("http://welvadex.example")
     End Sub
 End Class
