@@ -56,11 +56,22 @@ Public Class JntroTests
         Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(form) TypeOf form Is CompletionForm)
     End Sub
 
-    <Fact>
-    Public Sub MissingPatchFileStopsTheSwitchHalfway()
-        File.Delete(Path.Combine("patchswitcher", "1.61", "contentCrc32.con"))
-        Assert.Throws(Of FileNotFoundException)(Sub() CType(intro.Controls("Button1"), Button).PerformClick())
-        Assert.Equal({"1.61 BF1942.exe", "1.61 BF1942_w32ded.exe", "old", "old"}, Targets.Select(AddressOf File.ReadAllText))
+    <Theory>
+    <InlineData("Button1", "1.61")>
+    <InlineData("Button2", "1.6")>
+    Public Sub MissingPatchFileStopsTheSwitchBeforeAnyFileIsReplaced(button As String, patch As String)
+        File.Delete(Path.Combine("patchswitcher", patch, "contentCrc32.con"))
+        Dim shown As Form = Nothing
+        Dim closer As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler closer.Tick, Sub()
+                                    shown = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(form) form.Modal)
+                                    shown?.Close()
+                                End Sub
+        CType(intro.Controls(button), Button).PerformClick()
+        closer.Dispose()
+        Assert.NotNull(shown)
+        Assert.Equal({"old", "old", "old", "old"}, Targets.Select(AddressOf File.ReadAllText))
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(form) TypeOf form Is CompletionForm)
     End Sub
 
     <Fact>
