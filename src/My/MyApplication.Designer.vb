@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.JallaLin.Jntro
+            Me.MainForm = Global.JallaLin.Intro
         End Sub
     End Class
 End Namespace

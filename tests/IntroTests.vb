@@ -1,13 +1,13 @@
 ''' <summary>
 ''' Each test runs in a new game folder, current as the program needs, holding both patch sets with distinct contents.
 ''' </summary>
-Public Class JntroTests
+Public Class IntroTests
     Implements IDisposable
 
     Private Shared ReadOnly Targets As String() = {"BF1942.exe", "BF1942_w32ded.exe", Path.Combine("Mods", "bf1942", "contentCrc32.con"), Path.Combine("Mods", "bf1942", "init.con")}
     Private ReadOnly home As String = Environment.CurrentDirectory
     Private ReadOnly game As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-    Private ReadOnly intro As New Jntro()
+    Private ReadOnly intro As New Intro()
 
     Public Sub New()
         Directory.CreateDirectory(Path.Combine(game, "Mods", "bf1942"))
@@ -40,10 +40,10 @@ Public Class JntroTests
     End Class
 
     <Fact>
-    Public Sub ProgramOpensJntroWithItsIcon()
+    Public Sub ProgramOpensIntroWithItsIcon()
         Dim main = New StartedApplication().CreateMainForm()
         main.Show()
-        Assert.IsType(Of Jntro)(main)
+        Assert.IsType(Of Intro)(main)
         Assert.NotSame(New Form().Icon, main.Icon)
     End Sub
 

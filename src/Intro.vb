@@ -1,4 +1,4 @@
-Public Class Jntro
+Public Class Intro
 
     Private ReadOnly PatchFiles As String() = {"BF1942.exe", "BF1942_w32ded.exe", "contentCrc32.con", "init.con"}
 
